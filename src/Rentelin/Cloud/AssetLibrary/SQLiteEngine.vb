@@ -68,13 +68,13 @@ Public Class SQLiteEngine
     Public Function ReadTable(sql As String) As DataTable
 
         Try
-            Dim cmd As New SqlitE.SQLiteCommand(sql, Connection)
+            Dim cmd As New SQLiteCommand(sql, Connection)
             Dim da As New SQLiteDataAdapter(cmd)
             Dim dt As New DataTable
 
             da.Fill(dt)
-            da.Dispose
-            cmd.Dispose
+            da.Dispose()
+            cmd.Dispose()
 
             Return dt
         Catch ex As Exception
@@ -87,11 +87,11 @@ Public Class SQLiteEngine
     ''' <summary>
     ''' The parameter shadows the Connection field; any failure returns False without a message.
     ''' </summary>
-    Public Function SqlExecute(sql As String, Connection As SqlitE.SQLiteConnection) As Boolean
-        Dim cmd As SqlitE.SQLiteCommand = Nothing
+    Public Function SqlExecute(sql As String, Connection As SQLiteConnection) As Boolean
+        Dim cmd As SQLiteCommand = Nothing
 
         Try
-            cmd = New SqlitE.SQLiteCommand(sql, Connection)
+            cmd = New SQLiteCommand(sql, Connection)
             cmd.ExecuteNonQuery()
             Return True
         Catch
