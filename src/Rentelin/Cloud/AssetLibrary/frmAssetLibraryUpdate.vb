@@ -10,7 +10,7 @@ Public Class frmAssetLibraryUpdate
     Public Shared ProgressValue As Integer
     Public Shared Info As String
     Public Shared CanCancel As Boolean = True
-    Public Shared CancelClicked As Boolean = false
+    Public Shared CancelClicked As Boolean = False
     Public ProcessFailed As Boolean = False
 
     Sub New()
@@ -30,7 +30,7 @@ Public Class frmAssetLibraryUpdate
 
     Private Sub UITimer_Tick( sender As Object,  e As EventArgs) Handles UITimer.Tick
         lbInfo.Text = Info
-        Progress.value  = ProgressValue
+        Progress.Value = ProgressValue
         Button1.Enabled = CanCancel
     End Sub
 
