@@ -8,7 +8,7 @@ Public Class LibraryFileInfo
     ''' <summary>
     ''' Starts at the Globals.Modules value 0 until a caller assigns a level.
     ''' </summary>
-    Public Level As Globals.Modules = 0
+    Public Level As Globals.Modules = Globals.Modules.None
     Public LibraryGUID As String
     Public LastChange As DateTime
 End Class
